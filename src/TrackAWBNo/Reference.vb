@@ -336,7 +336,7 @@ Namespace TrackAWBNo
         
         Private destinationField As Address
         
-        Private recipientDetailsField()() As EMailNotificationEventType
+        Private recipientDetailsField() As EMailNotificationEventType
         
         Public Property TrackingNumber() As String
             Get
@@ -408,7 +408,7 @@ Namespace TrackAWBNo
         End Property
         
         <System.Xml.Serialization.XmlArrayItemAttribute("NotificationEventsAvailable", GetType(EMailNotificationEventType), IsNullable:=false)>  _
-        Public Property RecipientDetails() As EMailNotificationEventType()()
+        Public Property RecipientDetails() As EMailNotificationEventType()
             Get
                 Return Me.recipientDetailsField
             End Get
