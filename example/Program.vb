@@ -1,8 +1,9 @@
 Imports System.IO
 Imports Fedx.AWBGenerationCommonFedx
+Imports Fedx.TrackAWBNo
 
 ' Books a two-piece shipment through FedxShip at the address that App.config gives, then prints
-' what FedxShip wrote back and the label files it saved.
+' what FedxShip wrote back, the label files it saved and the tracked status of the master AWB.
 Module Program
     Sub Main()
         Dim shipment As New AWBGenerationCommon With {
@@ -30,5 +31,15 @@ Module Program
                 Console.WriteLine("Label:    " & label)
             Next
         End If
+        If shipment.AWBNo = "" Then Return
+
+        Dim tracker As New TrackService()
+        Dim reply As TrackReply = tracker.track(New TrackRequest With {
+            .WebAuthenticationDetail = New WebAuthenticationDetail With {.UserCredential = New WebAuthenticationCredential With {.Key = shipment.TestKey, .Password = shipment.TestPassword}},
+            .ClientDetail = New ClientDetail With {.AccountNumber = shipment.AccountNumber, .MeterNumber = shipment.MeterNumber},
+            .Version = New VersionId(),
+            .SelectionDetails = {New TrackSelectionDetail With {.PackageIdentifier = New TrackPackageIdentifier With {.Type = TrackIdentifierType.TRACKING_NUMBER_OR_DOORTAG, .Value = shipment.AWBNo}}}})
+        Dim detail As TrackDetail = reply.CompletedTrackDetails(0).TrackDetails(0)
+        Console.WriteLine("Status:   " & If(detail.StatusDetail Is Nothing, detail.Notification.Message, detail.StatusDetail.Code & " " & detail.StatusDetail.Description))
     End Sub
 End Module
