@@ -33,10 +33,21 @@ Partial Public Class CarrierStandIn
         Dim reply As Object = New T()
         reply.TransactionDetail = request.TransactionDetail
         reply.Version = New VersionId()
-        reply.HighestSeverity = If(refusal Is Nothing, NotificationSeverityType.SUCCESS, NotificationSeverityType.ERROR)
-        reply.Notifications = {New Notification With {.Severity = reply.HighestSeverity, .Source = "trck",
-                                                      .Code = If(refusal Is Nothing, "0", "1000"), .Message = If(refusal, "Request was successfully processed.")}}
+        reply.Notifications = {TrackNotification(refusal)}
+        reply.HighestSeverity = reply.Notifications(0).Severity
         Return CType(reply, T)
+    End Function
+
+    ''' <summary>
+    ''' SUCCESS when there is no refusal, else ERROR with the refusal as its message.
+    ''' </summary>
+    Private Shared Function TrackNotification(ByVal refusal As String) As Notification
+        Return New Notification With {.Severity = If(refusal Is Nothing, NotificationSeverityType.SUCCESS, NotificationSeverityType.ERROR), .Source = "trck",
+                                      .Code = If(refusal Is Nothing, "0", "1000"), .Message = If(refusal, "Request was successfully processed.")}
+    End Function
+
+    Private Shared Function UnknownNumber(ByVal number As String) As String
+        Return "Tracking number " & number & " is not a shipment booked here."
     End Function
 
     Private Shared Function TrackRefusal(ByVal authentication As WebAuthenticationDetail, ByVal client As ClientDetail) As String
@@ -59,7 +70,7 @@ Partial Public Class CarrierStandIn
         Dim refusal As String = TrackRefusal(request.WebAuthenticationDetail, request.ClientDetail)
         If refusal IsNot Nothing Then Return refusal
         piece = FindPiece(number)
-        If piece Is Nothing Then Return "Tracking number " & number & " is not a shipment booked here."
+        If piece Is Nothing Then Return UnknownNumber(number)
         Return Nothing
     End Function
 
@@ -88,14 +99,12 @@ Partial Public Class CarrierStandIn
     Private Function TrackDetailOf(ByVal number As String) As TrackDetail
         Dim piece As BookedPiece = FindPiece(number)
         If piece Is Nothing Then
-            Return New TrackDetail With {.TrackingNumber = number, .Notification = New Notification With {
-                .Severity = NotificationSeverityType.ERROR, .Source = "trck", .Code = "9040",
-                .Message = "This tracking number cannot be found: " & number & " is not a shipment booked here."}}
+            Return New TrackDetail With {.TrackingNumber = number, .Notification = TrackNotification(UnknownNumber(number))}
         End If
         Dim shipment As Ship.RequestedShipment = piece.Request.RequestedShipment
         Dim line As Ship.RequestedPackageLineItem = shipment.RequestedPackageLineItems(0)
         Return New TrackDetail With {
-            .Notification = New Notification With {.Severity = NotificationSeverityType.SUCCESS, .Source = "trck", .Code = "0", .Message = "Request was successfully processed."},
+            .Notification = TrackNotification(Nothing),
             .TrackingNumber = piece.TrackingNumber,
             .StatusDetail = New TrackStatusDetail With {.Code = "OC", .Description = "Shipment information sent to FedEx"},
             .CarrierCode = CarrierCodeType.FDXE, .CarrierCodeSpecified = True,
