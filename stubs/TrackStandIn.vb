@@ -155,10 +155,12 @@ Partial Public Class CarrierStandIn
         End If
         Dim reply As SendNotificationsReply = Answered(Of SendNotificationsReply)(request, refusal)
         If refusal Is Nothing Then
+            ' A booked package is not delivered yet, so its exception and delivery events are still open to a recipient.
             Dim shipment As Ship.RequestedShipment = piece.Request.RequestedShipment
             reply.Packages = {New TrackNotificationPackage With {
                 .TrackingNumber = piece.TrackingNumber, .CarrierCode = CarrierCodeType.FDXE, .CarrierCodeSpecified = True,
-                .ShipDate = shipment.ShipTimestamp.Date, .ShipDateSpecified = True, .Destination = TrackAddress(shipment.Recipient?.Address)}}
+                .ShipDate = shipment.ShipTimestamp.Date, .ShipDateSpecified = True, .Destination = TrackAddress(shipment.Recipient?.Address),
+                .RecipientDetails = {EMailNotificationEventType.ON_EXCEPTION, EMailNotificationEventType.ON_DELIVERY}}}
         End If
         Return reply
     End Function

@@ -88,6 +88,7 @@ Public Class TrackTests
         Assert.Equal(NotificationSeverityType.SUCCESS, reply.HighestSeverity)
         Assert.Equal(number, reply.Packages.Single().TrackingNumber)
         Assert.Equal("New York", reply.Packages.Single().Destination.City)
+        Assert.Equal({EMailNotificationEventType.ON_EXCEPTION, EMailNotificationEventType.ON_DELIVERY}, reply.Packages.Single().RecipientDetails)
     End Sub
 
     <Fact>
