@@ -500,7 +500,7 @@ Public Class FedxAWBGeneration
             ' The EPL2 text is cut at each CRLF followed by "N", and only the first non-empty
             ' block is written back, wrapped in those separators. If the separator never occurs
             ' the whole text is kept with "N" added in front. An empty file makes substrings(0)
-            ' throw, and the empty Catch below swallows that.
+            ' throw, and the Catch below reports that in ErrorMsg.
             Dim substrings() As String = sZpl.Split(New String() {vbCrLf + "N"}, StringSplitOptions.RemoveEmptyEntries)
             ' The file is rewritten even when PrintLabel is False.
             File.WriteAllText(labelFileName, vbCrLf + "N" + substrings(0) & vbCrLf + "N" + vbCrLf)
@@ -543,7 +543,8 @@ Public Class FedxAWBGeneration
             ' The process is not waited on, and print.bat is rewritten for every label.
             proc.Start()
         Catch ex As Exception
-
+            ' A failure to read, trim or print the label is reported in ErrorMsg.
+            objFedx_local.ErrorMsg = ex.Message + vbCrLf + objFedx_local.ErrorMsg
         End Try
     End Sub
 

@@ -85,11 +85,11 @@ Public Class ShipTests
     End Sub
 
     <Fact>
-    Public Sub PrintLabel_WithNoPrinter_StillSavesTheTrimmedLabel()
+    Public Sub PrintLabel_WithNoPrinterOrScreen_SavesTheTrimmedLabelAndReportsTheFailure()
         StandIn()
         Dim shipment As AWBGenerationCommon = Ship(NewShipment(1), printLabel:=True)
 
-        Assert.Equal("", shipment.ErrorMsg)
+        Assert.NotEqual("", shipment.ErrorMsg)
         AssertTrimmedLabel(LabelFile(shipment, shipment.AWBNo), shipment.AWBNo)
     End Sub
 
