@@ -8,7 +8,7 @@ Public Class FedxAWBGeneration
     Dim objFedx_local As New Fedx.AWBGenerationCommonFedx.AWBGenerationCommon
 
 
-    Dim SingheAddress As Boolean = True
+    Dim SingleAddress As Boolean = True
     ''' <summary>
     ''' Persists on the instance between calls and is only assigned inside the follow-up loop.
     ''' </summary>
@@ -31,9 +31,9 @@ Public Class FedxAWBGeneration
             ' Set on every call, so within FedxShip street lines are always split at 35 characters
             ' with commas removed. A 50-character street gives a 35-character first line and a
             ' 15-character second line.
-            SingheAddress = False
+            SingleAddress = False
 
-            Dim fedExPrepreparedRequest As ProcessShipmentRequest = CreateShipmentRequest()
+            Dim fedExPreparedRequest As ProcessShipmentRequest = CreateShipmentRequest()
 
             'Initialize the service.
             Dim service As New ShipService()
@@ -41,7 +41,7 @@ Public Class FedxAWBGeneration
             '' '' Call the processShipment web service passing in a 
             '' ''ProcessShipmentRequest representing the shipment to process.
 
-            Dim reply As ProcessShipmentReply = service.processShipment(fedExPrepreparedRequest)
+            Dim reply As ProcessShipmentReply = service.processShipment(fedExPreparedRequest)
 
             ' Anything other than ERROR or FAILURE, such as WARNING or NOTE, counts as success.
             If (reply.HighestSeverity <> NotificationSeverityType.ERROR) And (reply.HighestSeverity <> NotificationSeverityType.FAILURE) Then
@@ -54,15 +54,12 @@ Public Class FedxAWBGeneration
                     ' always uses 1 (see SetPackageLineItems).
                     Sno = x + 2
 
-                    Dim fedExPrepreparedRequest1 As ProcessShipmentRequest = CreateShipmentRequest()
-
-                    'Initialize the service.
-                    Dim service1 As New ShipService()
+                    Dim fedExPreparedRequest1 As ProcessShipmentRequest = CreateShipmentRequest()
 
                     '' '' Call the processShipment web service passing in a 
                     '' ''ProcessShipmentRequest representing the shipment to process.
 
-                    Dim reply1 As ProcessShipmentReply = service.processShipment(fedExPrepreparedRequest1)
+                    Dim reply1 As ProcessShipmentReply = service.processShipment(fedExPreparedRequest1)
 
 
                     ' A failed follow-up piece adds its notifications to ErrorMsg but does not
@@ -88,7 +85,7 @@ Public Class FedxAWBGeneration
         Catch ex As Exception
             ' Any exception replaces the notification text collected so far with the exception
             ' message.
-            objfedx.ErrorMsg = ex.Message.ToString()
+            objfedx.ErrorMsg = ex.Message
         End Try
 
 
@@ -170,9 +167,6 @@ Public Class FedxAWBGeneration
     End Sub
 
     Sub SetSender(ByRef request As ProcessShipmentRequest)
-        Dim i As Long = 0
-        Dim remainder As Double = 0
-        Dim Length1 As Long = 0
         request.RequestedShipment.Shipper = New Party()
 
         request.RequestedShipment.Shipper.Contact = New Contact()
@@ -182,14 +176,14 @@ Public Class FedxAWBGeneration
 
         request.RequestedShipment.Shipper.Address = New Fedx.GenerateAWBNo.Address()
 
-        If SingheAddress Then
+        If SingleAddress Then
             request.RequestedShipment.Shipper.Address.StreetLines = New String() {objFedx_local.SenderStreetLines}
         Else
             ' A null SenderStreetLines throws here.
             If objFedx_local.SenderStreetLines.Length <= 35 Then
-                request.RequestedShipment.Shipper.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(Length1).Replace(",", "").Trim}
+                request.RequestedShipment.Shipper.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Replace(",", "").Trim}
             Else
-                request.RequestedShipment.Shipper.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(Length1, 35).Replace(",", "").Trim, objFedx_local.SenderStreetLines.Substring(35).Replace(",", "").Trim}
+                request.RequestedShipment.Shipper.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(0, 35).Replace(",", "").Trim, objFedx_local.SenderStreetLines.Substring(35).Replace(",", "").Trim}
             End If
         End If
         request.RequestedShipment.Shipper.Address.City = objFedx_local.SenderCity
@@ -202,9 +196,6 @@ Public Class FedxAWBGeneration
     End Sub
 
     Sub SetRecipient(ByRef request As ProcessShipmentRequest)
-        Dim i As Long = 0
-        Dim remainder As Double = 0
-        Dim Length1 As Long = 0
 
         request.RequestedShipment.Recipient = New Party()
         request.RequestedShipment.Recipient.Contact = New Contact()
@@ -214,14 +205,14 @@ Public Class FedxAWBGeneration
 
         request.RequestedShipment.Recipient.Address = New Fedx.GenerateAWBNo.Address()
 
-        If SingheAddress Then
+        If SingleAddress Then
             request.RequestedShipment.Recipient.Address.StreetLines = New String() {objFedx_local.RecipientStreetLines}
         Else
 
             If objFedx_local.RecipientStreetLines.Length <= 35 Then
-                request.RequestedShipment.Recipient.Address.StreetLines = New String() {objFedx_local.RecipientStreetLines.Substring(Length1).Replace(",", "").Trim}
+                request.RequestedShipment.Recipient.Address.StreetLines = New String() {objFedx_local.RecipientStreetLines.Replace(",", "").Trim}
             Else
-                request.RequestedShipment.Recipient.Address.StreetLines = New String() {objFedx_local.RecipientStreetLines.Substring(Length1, 35).Replace(",", "").Trim, objFedx_local.RecipientStreetLines.Substring(35).Replace(",", "").Trim}
+                request.RequestedShipment.Recipient.Address.StreetLines = New String() {objFedx_local.RecipientStreetLines.Substring(0, 35).Replace(",", "").Trim, objFedx_local.RecipientStreetLines.Substring(35).Replace(",", "").Trim}
             End If
         End If
 
@@ -255,9 +246,6 @@ Public Class FedxAWBGeneration
     End Sub
 
     Sub SetShipmentSpecialServicesRequested(ByRef request As ProcessShipmentRequest)
-        Dim objspecialservices As Fedx.GenerateAWBNo.ShipmentSpecialServicesRequested
-        Dim objcoddetail As Fedx.GenerateAWBNo.CodDetail
-
         ' Enable COD as a Special Service
 
         If objFedx_local.isCodShipment = True Then
@@ -291,9 +279,6 @@ Public Class FedxAWBGeneration
     ''' The financial institution contact and address are the sender's.
     ''' </summary>
     Sub SetFinancialInstitionContactAndAddress(ByRef CodDetail As Fedx.GenerateAWBNo.CodDetail)
-        Dim i As Long = 0
-        Dim remainder As Double = 0
-        Dim Length1 As Long = 0
         CodDetail.FinancialInstitutionContactAndAddress = New ContactAndAddress()
 
         CodDetail.FinancialInstitutionContactAndAddress.Contact = New Contact()
@@ -303,14 +288,14 @@ Public Class FedxAWBGeneration
 
         CodDetail.FinancialInstitutionContactAndAddress.Address = New Fedx.GenerateAWBNo.Address()
 
-        If SingheAddress Then
+        If SingleAddress Then
             CodDetail.FinancialInstitutionContactAndAddress.Address.StreetLines = New String() {objFedx_local.SenderStreetLines}
         Else
 
             If objFedx_local.SenderStreetLines.Length <= 35 Then
-                CodDetail.FinancialInstitutionContactAndAddress.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(Length1).Replace(",", "").Trim}
+                CodDetail.FinancialInstitutionContactAndAddress.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Replace(",", "").Trim}
             Else
-                CodDetail.FinancialInstitutionContactAndAddress.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(Length1, 35).Replace(",", "").Trim, objFedx_local.SenderStreetLines.Substring(35).Replace(",", "").Trim}
+                CodDetail.FinancialInstitutionContactAndAddress.Address.StreetLines = New String() {objFedx_local.SenderStreetLines.Substring(0, 35).Replace(",", "").Trim, objFedx_local.SenderStreetLines.Substring(35).Replace(",", "").Trim}
             End If
         End If
         CodDetail.FinancialInstitutionContactAndAddress.Address.City = objFedx_local.SenderCity
@@ -453,19 +438,19 @@ Public Class FedxAWBGeneration
     End Sub
 
     Sub ShowShipmentLabels(ByRef CompletedShipmentDetail As CompletedShipmentDetail, ByRef packageDetail As CompletedPackageDetail, ByVal isCodShipment As Boolean)
-        Dim file As String = ""
+        Dim labelFolder As String = ""
 
         ' Parts(0) assumes the label has at least one part. A failure here surfaces as ErrorMsg
         ' through FedxShip.
         If Not packageDetail.Label.Parts(0).Image Is Nothing Then
             ' Labels are grouped in one folder per CustomsClearanceCustomerReferenceNo under
             ' FilePath\FEDEX.
-            file = objFedx_local.FilePath + "\FEDEX\" + objFedx_local.CustomsClearanceCustomerReferenceNo + "\"
-            If Not Directory.Exists(file) Then Directory.CreateDirectory(file)
+            labelFolder = objFedx_local.FilePath + "\FEDEX\" + objFedx_local.CustomsClearanceCustomerReferenceNo + "\"
+            If Not Directory.Exists(labelFolder) Then Directory.CreateDirectory(labelFolder)
 
             ' "/" is not allowed in a file name, so an invoice "A/1" gives
             ' "INV(A-1)AWB(<tracking>).txt".
-            Dim labelFileName As String = file + "INV(" + objFedx_local.CustomerReferenceNo.Replace("/", "-") + ")AWB(" + packageDetail.TrackingIds(0).TrackingNumber + ").txt"
+            Dim labelFileName As String = labelFolder + "INV(" + objFedx_local.CustomerReferenceNo.Replace("/", "-") + ")AWB(" + packageDetail.TrackingIds(0).TrackingNumber + ").txt"
             SaveLabel(labelFileName, packageDetail.Label.Parts(0).Image)
 
             ' The COD return label is saved only for single-piece COD shipments, with the suffix
@@ -474,7 +459,7 @@ Public Class FedxAWBGeneration
                 For Each associatedShipmentDetail As AssociatedShipmentDetail In CompletedShipmentDetail.AssociatedShipments
                     If associatedShipmentDetail.Type = AssociatedShipmentType.COD_RETURN Then
                         If Not associatedShipmentDetail.Label.Parts(0).Image Is Nothing Then
-                            Dim CODReturnFileName As String = file + "INV(" + objFedx_local.CustomerReferenceNo.Replace("/", "-") + ")AWB(" + packageDetail.TrackingIds(0).TrackingNumber + ")CR.txt"
+                            Dim CODReturnFileName As String = labelFolder + "INV(" + objFedx_local.CustomerReferenceNo.Replace("/", "-") + ")AWB(" + packageDetail.TrackingIds(0).TrackingNumber + ")CR.txt"
                             SaveLabel(CODReturnFileName, associatedShipmentDetail.Label.Parts(0).Image)
                         End If
                     End If
@@ -490,48 +475,48 @@ Public Class FedxAWBGeneration
     Sub SaveLabel(ByRef labelFileName As String, ByRef labelBuffer As Byte())
         ' FileMode.Create overwrites an existing label of the same name. This write is outside the
         ' Try, so its exceptions reach the Catch in FedxShip and become ErrorMsg.
-        Dim binaryWriter As New FileStream(labelFileName, FileMode.Create)
-        binaryWriter.Write(labelBuffer, 0, labelBuffer.Length)
-        binaryWriter.Close()
+        Dim labelStream As New FileStream(labelFileName, FileMode.Create)
+        labelStream.Write(labelBuffer, 0, labelBuffer.Length)
+        labelStream.Close()
         Threading.Thread.Sleep(1000)
         Try
-            Dim sZpl As String = My.Computer.FileSystem.ReadAllText(labelFileName)
+            Dim labelText As String = My.Computer.FileSystem.ReadAllText(labelFileName)
 
             ' The EPL2 text is cut at each CRLF followed by "N", and only the first non-empty
             ' block is written back, wrapped in those separators. If the separator never occurs
             ' the whole text is kept with "N" added in front. An empty file makes substrings(0)
             ' throw, and the Catch below reports that in ErrorMsg.
-            Dim substrings() As String = sZpl.Split(New String() {vbCrLf + "N"}, StringSplitOptions.RemoveEmptyEntries)
+            Dim substrings() As String = labelText.Split(New String() {vbCrLf + "N"}, StringSplitOptions.RemoveEmptyEntries)
             ' The file is rewritten even when PrintLabel is False.
             File.WriteAllText(labelFileName, vbCrLf + "N" + substrings(0) & vbCrLf + "N" + vbCrLf)
 
             If PrintLabel = False Then Exit Sub
 
             Dim pset As New PrinterSettings
-            Dim prtr As String = ""
-            Dim prtr1 As String
-            ' After the loop prtr is empty only when no printers are installed. Without a default
-            ' printer it holds the last name listed.
-            For Each prtr In PrinterSettings.InstalledPrinters
-                pset.PrinterName = prtr
+            Dim printerName As String = ""
+            Dim savedPrinterName As String
+            ' After the loop printerName is empty only when no printers are installed. Without a
+            ' default printer it holds the last name listed.
+            For Each printerName In PrinterSettings.InstalledPrinters
+                pset.PrinterName = printerName
                 If pset.IsDefaultPrinter Then
                     Exit For
                 End If
 
             Next
-            If prtr = "" Then
+            If printerName = "" Then
                 MsgBox("No default printer is selected or installed to print on Thermal Printer.")
                 Exit Sub
             End If
             ' The printer name is stored only the first time. Later runs print to the stored name
             ' even if the default printer changes.
             If File.Exists(AppDomain.CurrentDomain.BaseDirectory + "\DefaultPrinter.txt") = False Then
-                File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\DefaultPrinter.txt", prtr)
+                File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\DefaultPrinter.txt", printerName)
             End If
-            prtr1 = File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory + "\DefaultPrinter.txt")
+            savedPrinterName = File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory + "\DefaultPrinter.txt")
             ' Percent signs are doubled because cmd expands %...% even inside quotes. The printer
             ' name is not quoted, so EscapeBatchWord also carets cmd's special characters.
-            File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\print.bat", "Copy " + """" + labelFileName.Replace("%", "%%") + """ " + EscapeBatchWord(prtr1) + "")
+            File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\print.bat", "Copy " + """" + labelFileName.Replace("%", "%%") + """ " + EscapeBatchWord(savedPrinterName))
             Threading.Thread.Sleep(1000)
             Dim procStartInfo As New ProcessStartInfo()
             procStartInfo.CreateNoWindow = False
